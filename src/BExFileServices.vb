@@ -557,7 +557,7 @@ Public Class BExFileServices
 
                 iFileInfo = New System.IO.FileInfo(mystr)
                 If BExTrace.TrcApp.TraceInfo Then
-                    Trace.Assert(iFileInfo.FullName.StartsWith(ifromDirectoryFN))
+                    System.Diagnostics.Trace.Assert(iFileInfo.FullName.StartsWith(ifromDirectoryFN))
                 End If
                 ' The target name is the source full name minus the source prefix. Example: from
                 ' "C:\a\" with file "C:\a\sub\x.txt" gives to + "sub\x.txt". So ifromDirectoryFN

@@ -349,7 +349,7 @@ L0:
         On Error Resume Next
         mtUIDs = Nothing
         BexDebug.CloseTraceFile()
-        Trace.Flush()
+        System.Diagnostics.Trace.Flush()
         On Error GoTo 0
     End Sub
 

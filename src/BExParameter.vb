@@ -104,7 +104,7 @@ Public Class BExParameter
             x = New System.Xml.Serialization.XmlSerializer(section.GetType())
             x.Serialize(strWriter, section)
         Catch e As Exception
-            Trace.WriteLine("Serialization failed: " & e.Message)
+            System.Diagnostics.Trace.WriteLine("Serialization failed: " & e.Message)
         End Try
         Return strWriter.GetStringBuilder.ToString
     End Function

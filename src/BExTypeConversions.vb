@@ -54,7 +54,7 @@ Public Class BExTypeConversions
                 ' Prefixing "FF" makes the colour opaque: "336699" parses as &HFF336699. More than
                 ' six hex digits overflow Integer, and the error is traced and returns
                 ' Color.Empty.
-                Return Color.FromArgb(Integer.Parse("FF" & iStr, Globalization.NumberStyles.HexNumber))
+                Return Color.FromArgb(Integer.Parse("FF" & iStr, System.Globalization.NumberStyles.HexNumber))
             Catch e As Exception
                 BExTrace.WriteException("$ illegal RGB format : " & iStr, e)
                 Return Color.Empty
