@@ -330,9 +330,7 @@ Partial Public Class BExIcons
 
     Public Shared ReadOnly Property QDV_TECH_NAMES() As Integer
         Get
-            ' The first argument and the backing field belong to this property. The result depends
-            ' only on the first-read rule above.
-            If smQDV_TECH_NAMES = -1 Then smQDV_TECH_NAMES = BExImageServices.AddLocalBExImage(33, "QDV_MESSAGES")
+            If smQDV_TECH_NAMES = -1 Then smQDV_TECH_NAMES = BExImageServices.AddLocalBExImage(33, "QDV_TECH_NAMES")
             Return smQDV_TECH_NAMES
         End Get
     End Property

@@ -654,7 +654,6 @@ Public Class BExImageServices
         gImageListKeyToIndexCollection.Add(eLoadkey, (gBitmapCollection.Count - 1).ToString)
         gImageListKeyCollection.Add(gBitmapCollection.Count - 1, eLoadkey)
 
-        If Not eBitmap Is Nothing Then eBitmap.Dispose()
         Return eLoadedIcon
     End Function
 
