@@ -58,7 +58,6 @@ Public Class BExRegistryServices
                 Exit Function
             End If
 
-            iValueName = iValueName & vbNullChar ' required for API's otherwise ERROR for VB.NET
             ' GetValue returns iDefault when the value is missing. A DWORD value comes back as its
             ' decimal text. A value that cannot convert to String, such as a multi-string, throws,
             ' and the default is used.
@@ -104,7 +103,6 @@ Public Class BExRegistryServices
                 Exit Function
             End If
 
-            iValueName = iValueName & vbNullChar ' required for API's otherwise ERROR for VB.NET
             lValue = RateSubKey.GetValue(iValueName, iDefault)
 
             lFound = True
@@ -169,7 +167,6 @@ Public Class BExRegistryServices
                 Exit Function
             End If
 
-            iValueName = iValueName & vbNullChar ' required for API's otherwise ERROR for VB.NET
             ' Without a default, GetValue returns Nothing for a missing value, which leaves lFound
             ' False.
             lVal = rateSubKey.GetValue(iValueName)
@@ -218,7 +215,6 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
                 Return iDefault ' does not exist
             End If
 
-            iValueName = iValueName & vbNullChar ' required for API's otherwise ERROR for VB.NET
             lVal = rateSubKey.GetValue(iValueName)
 
             If Not lVal Is Nothing Then
