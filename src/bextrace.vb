@@ -148,6 +148,7 @@ Public Class BExTrace
                 If lTraceLevel > 0 Then Call SetTraceLevel(lTraceLevel)
                 If lTraceLevel = -1 Then Call SetTraceLevel(level)
                 OpenTraceListener(iFilePrefix, lCfgDirRoot)
+                mTraceOpened = True
                 ' Any value that does not read as -1 turns reproducible mode on, including "0" or
                 ' unparsable text.
                 If GetTraceLevelFromEnvironment(cBEXTRACE_REPRODUCE) <> -1 Then ReproducibleTrace = True
@@ -526,8 +527,8 @@ Public Class BExTrace
 
     Private Shared Sub SetTraceLevel(ByVal iSw As TraceSwitch, ByVal iLevel As Integer)
         Call WriteLine("Tracelevel of " + iSw.DisplayName + " is set to : " & iLevel)
-        ' Values 3 and 4 both select Verbose; anything outside 0 to 4, including -1, turns the
-        ' switch off.
+        ' Values 0 to 4 follow TraceLevel; anything outside 0 to 4, including -1, turns the switch
+        ' off.
         Select Case iLevel
             Case 0
                 iSw.Level = TraceLevel.Off
@@ -536,13 +537,13 @@ Public Class BExTrace
             Case 2
                 iSw.Level = TraceLevel.Warning
             Case 3
-                iSw.Level = TraceLevel.Verbose
+                iSw.Level = TraceLevel.Info
             Case 4
                 iSw.Level = TraceLevel.Verbose
             Case Else
                 iSw.Level = TraceLevel.Off
         End Select
-        Call WriteLine("Tracelevel of " + iSw.DisplayName + " altered : " + TrcApp.Level.ToString)
+        Call WriteLine("Tracelevel of " + iSw.DisplayName + " altered : " + iSw.Level.ToString)
     End Sub
 
     ''' <summary>
@@ -656,7 +657,7 @@ Public Class BExTrace
                 AddThreadInfo = "#T:" + System.Threading.Thread.CurrentThread.GetHashCode().ToString + "/" + System.Threading.Thread.CurrentThread.Name + "#;"
             End If
         ElseIf sReproducibleTrace Then
-            AddThreadInfo = "#T:0/" + "NN;#;"
+            AddThreadInfo = "#T:0/" + "NN#;"
         Else
             AddThreadInfo = "#T:" + System.Threading.Thread.CurrentThread.GetHashCode().ToString + "/" + "NN#;"
         End If
@@ -934,7 +935,7 @@ Public Class BExTrace
         ' an exception is given.
         Dim lES As String = AddPerfInfo() + AddThreadInfo() + iComment + vbCrLf
         If Not iException Is Nothing Then lES = lES + iException.Message + vbCrLf
-        If iTraceLevel > TraceLevel.Verbose And Not iException Is Nothing Then
+        If iTraceLevel >= TraceLevel.Verbose And Not iException Is Nothing Then
             lES = lES + "Ex:;" + iException.ToString() + ";Mgs:;" + iException.Message + ";StackTrace:;" + iException.StackTrace
             lES = lES + "Ex:;" + iException.ToString() + ";Msg:;" + iException.Message + ";StackTrace:;" + _
                  HelperFunctions.IIfString(iException.Source <> String.Empty, "Source=" + iException.Source, "") + iException.StackTrace
