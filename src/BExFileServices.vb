@@ -438,7 +438,7 @@ Public Class BExFileServices
             Else
                 QuotedFile = ResolveFilename(fn)
             End If
-            ExceuteProcess(QuotedFile, 30000)
+            Return ExceuteProcess(QuotedFile, 30000)
         Catch ex As Exception
             BExTrace.WriteException("ExecutePath", ex)
         Finally
@@ -483,7 +483,7 @@ Public Class BExFileServices
         Try
             ' No directory change happens here, so a relative name is found from the current
             ' directory or PATH.
-            Shell(iFilename, AppWinStyle.MinimizedNoFocus, True, 30000)
+            Return Shell(iFilename, AppWinStyle.MinimizedNoFocus, True, 30000)
         Catch ex As Exception
             BExTrace.WriteException("ExecutePath", ex)
             Throw (ex)
@@ -624,7 +624,7 @@ Public Class BExFileServices
                     If br.BaseStream.Length = br2.BaseStream.Length Then
                         CompareFiles = 0
                         ' The loop stops at the first differing byte, so later bytes are not read.
-                        While CompareFiles = 0 AndAlso (br.PeekChar() <> (-1))
+                        While CompareFiles = 0 AndAlso br.BaseStream.Position < br.BaseStream.Length
                             If br.ReadByte() <> br2.ReadByte() Then CompareFiles = 2
                         End While
                     Else
@@ -687,8 +687,8 @@ Public Class BExFileServices
     Public Shared Sub RemoveDirForcedFN(ByVal iDirectoryFN As String)
         Dim myarr As ArrayList
         Dim mystr As String
-        ' Deletes files recursively. The non-recursive Directory.Delete then succeeds only when no
-        ' subfolders remain, and a failure is only traced.
+        ' Deletes files recursively, then the folder with its subfolders. A failure is only
+        ' traced.
         myarr = BExDirectoryServices.GetFiles(iDirectoryFN, "*.*", True, 0)
 
         For Each mystr In myarr
@@ -705,7 +705,7 @@ Public Class BExFileServices
             End Try
         Next
         Try
-            Directory.Delete(iDirectoryFN)
+            Directory.Delete(iDirectoryFN, True)
         Catch ex As Exception
             BExTrace.WriteException("$Removal of Directory failed  " + iDirectoryFN, ex)
         End Try
@@ -1013,7 +1013,7 @@ Public Class BExFileServices
         BExTrace.WriteLine("ForceReloadFile :" & fn)
         Try
             ' ForceReloadFile bedeutet auch, dass die Ziele nie in einem Installationsverzeichnis liegen
-            CreatePath(ResolveFilename((ExtractPath(fn))))
+            CreatePath(ExtractPath(fn))
         Catch eX As Exception
             BExTrace.WriteException("ForceReloadFile: Exception when creating path", eX)
         End Try
@@ -1069,7 +1069,7 @@ Public Class BExFileServices
         ' Interlocked.Increment gives each caller a distinct number across threads. "{0,3:#}" pads
         ' to width 3 with spaces, which become zeros: 7 gives "007", while 1234 stays "1234".
         Threading.Interlocked.Exchange(lkeyno, Threading.Interlocked.Increment(keyscratchno))
-        Return "scratch/scratch" + String.Format("{0,3:#}", lkeyno).Replace(" ", "0")
+        Return "scratch/scratch" + String.Format("{0,3:#}", lkeyno).Replace(" ", "0") + extension
     End Function
 
     Public Shared Function GetSessionFilename(Optional ByVal extension As String = ".html") As String
