@@ -50,10 +50,12 @@ Public NotInheritable Class BExTools
     Public Shared ReadOnly Property ReportDesigner(ByVal iPath As String) As IReportDesigner
         Get
 
-            ' Every read loads the assembly and creates a new designer. The stored weak reference
-            ' is never checked, so no instance is reused.
-            Dim lReportDesigner = CType(GetClassFromAssembly(iPath, cReportDesignerAssemblyFile, cReportDesignerClass), IReportDesigner)
-            mReportDesigner = New WeakReference(lReportDesigner)
+            ' A live instance is reused and iPath is then ignored, as in QueryDesigner.
+            If mReportDesigner Is Nothing OrElse mReportDesigner.IsAlive = False Then
+
+                Dim lReportDesigner = CType(GetClassFromAssembly(iPath, cReportDesignerAssemblyFile, cReportDesignerClass), IReportDesigner)
+                mReportDesigner = New WeakReference(lReportDesigner)
+            End If
 
             Return CType(mReportDesigner.Target, IReportDesigner)
         End Get
