@@ -50,7 +50,7 @@ Dim ltByteUid(16) As Byte
 
   ' Move GUID into Word array (bytewise)
   For li = 0 To PI_NUMWORDS - 1
-    ltWordsUId(li) = 65536L * ltByteUid(li * 2) + ltByteUid(li * 2 + 1)
+    ltWordsUId(li) = 256L * ltByteUid(li * 2) + ltByteUid(li * 2 + 1)
   Next li
 
   ' Perform repetitive reduced base 65536 feedback about the 128 bit number

@@ -354,6 +354,7 @@ L0:
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Destroy()
         GC.SuppressFinalize(Me)
     End Sub
 #End Region

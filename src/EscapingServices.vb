@@ -106,12 +106,13 @@ Public Class EscapingServices
         Return oSWriter.GetStringBuilder.ToString
     End Function
 
-    Shared Function string2ByteArrWideBE(ByVal iStr As String) As Byte
+    Shared Function string2ByteArrWideBE(ByVal iStr As String) As Byte()
         Dim oByteArr(iStr.Length * 2 - 1) As Byte
         For i As Integer = 0 To iStr.Length - 1
             oByteArr(i * 2) = CByte(AscW(iStr(i)) \ &H100)
             oByteArr(i * 2 + 1) = CByte(AscW(iStr(i)) Mod &H100)
         Next
+        Return oByteArr
     End Function
 
     Shared Function encodeBase64(ByVal iMemoryStream As System.IO.MemoryStream) As String
