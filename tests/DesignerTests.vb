@@ -51,6 +51,7 @@ Public Class DesignerTests
                 Assert.True(BExTools.QueryDesigner(mBuildFolder).StartQueryDeleted())
             End Sub)
         Assert.Contains("query QUERY1 (UID1, GENUID1) on InfoProvider CUBE1", lOutput)
+        GC.KeepAlive(lDesigner)
     End Sub
 
 End Class
