@@ -70,7 +70,7 @@ Public Class BExFileServices
 
     Private Declare Function GetShortPathName Lib "kernel32" Alias _
     "GetShortPathNameA" (ByVal lpszLongPath As String, _
-    ByVal lpszShortPath As String, ByVal cchBuffer As Long) As Long
+    ByVal lpszShortPath As String, ByVal cchBuffer As Integer) As Integer
 
     Shared Function GetShortName(ByVal sLongFileName As String) As String
         Dim lRetVal As Long
@@ -224,7 +224,7 @@ Public Class BExFileServices
         ' Names are registered for collection only with warning tracing on. The keep flag follows
         ' error tracing.
         If BExTrace.TrcApp.TraceWarning Then
-            tmpFileCollection.AddFile(GetTempFileName, BExTrace.TrcApp.TraceError)
+            tmpFileCollection.AddFile(ResolveFilename(GetTempFileName), BExTrace.TrcApp.TraceError)
         End If
     End Function
 
@@ -351,9 +351,9 @@ Public Class BExFileServices
 
     Public Shared Function FileToByteArrFN(ByVal iFullname As String) As Byte()
         Dim mystream As System.IO.FileStream
-        ' FileStream with only a mode opens for read and write, so a read-only file cannot be read
-        ' this way. An empty file gives a zero-length array.
-        mystream = New System.IO.FileStream(iFullname, IO.FileMode.Open)
+        ' Opened for reading only, so a read-only file or one that another reader holds can be read.
+        ' An empty file gives a zero-length array.
+        mystream = New System.IO.FileStream(iFullname, IO.FileMode.Open, IO.FileAccess.Read)
         Dim iByteArr(mystream.Length() - 1) As Byte
 
         mystream.Read(iByteArr, 0, mystream.Length())
@@ -441,6 +441,7 @@ Public Class BExFileServices
             Return ExceuteProcess(QuotedFile, 30000)
         Catch ex As Exception
             BExTrace.WriteException("ExecutePath", ex)
+            Return -1
         Finally
             ' Finally restores the directory on every path, including failures.
             PopLocalDir()
@@ -543,7 +544,7 @@ Public Class BExFileServices
                 Try
                     ' Clears read-only so the overwriting copy below can succeed. A missing target
                     ' file is expected on the first sync and is ignored.
-                    File.SetAttributes(iToDirectoryFN + ExtractFile(mystr), IO.FileAttributes.Normal)
+                    File.SetAttributes(mCreateFile2(ifromDirectoryFN, iToDirectoryFN, mystr), IO.FileAttributes.Normal)
 
                 Catch x As FileNotFoundException
                     ' do nothing, just overwrite
@@ -612,7 +613,8 @@ Public Class BExFileServices
 
     ''' <summary>
     ''' Returns 0 for identical bytes, 1 for different lengths, and 2 for equal length with
-    ''' differing content. It stays -1 when either file cannot be opened.
+    ''' differing content. It stays -1 when either file cannot be opened, and is -3 (ERRCMP) when
+    ''' reading fails.
     ''' </summary>
     Public Shared Function CompareFiles(ByVal iFn1 As String, ByVal iFn2 As String) As Integer
         CompareFiles = -1
@@ -631,6 +633,7 @@ Public Class BExFileServices
                         CompareFiles = 1
                     End If
                 Catch exLengh As Exception
+                    CompareFiles = -3
                 Finally
                     br2.Close()
                 End Try
@@ -694,7 +697,7 @@ Public Class BExFileServices
         For Each mystr In myarr
             Try
                 Try
-                    File.SetAttributes(iDirectoryFN + ExtractFile(mystr), IO.FileAttributes.Normal)
+                    File.SetAttributes(mystr, IO.FileAttributes.Normal)
                 Catch ex As Exception
                     BExTrace.WriteException("$set attrib to normal: " + iDirectoryFN + mystr, ex)
                 End Try
@@ -722,7 +725,7 @@ Public Class BExFileServices
         For Each mystr In myarr
             Try
                 Try
-                    File.SetAttributes(iDirectoryFN + ExtractFile(mystr), IO.FileAttributes.Normal)
+                    File.SetAttributes(mystr, IO.FileAttributes.Normal)
                 Catch ex As Exception
                     BExTrace.WriteException("$ syndir set attrib to normal: " + iDirectoryFN + mystr, ex)
                 End Try

@@ -41,6 +41,9 @@ Public Class FileServicesTests
         Assert.Equal(11, BExFileServices.FileLength("sub\text.txt"))
         BExFileServices.ByteArrToString("bytes\data.bin", {0, 200, 255})
         Assert.Equal(New Byte() {0, 200, 255}, BExFileServices.FileToByteArr("bytes\data.bin"))
+        Using lHolder As FileStream = File.OpenRead(Full("bytes/data.bin"))
+            Assert.Equal(New Byte() {0, 200, 255}, BExFileServices.FileToByteArr("bytes\data.bin"))
+        End Using
         BExFileServices.DiscardFileSafe("sub\text.txt")
         Assert.False(BExFileServices.FileExists("sub\text.txt"))
         BExFileServices.DiscardFileSafe("missing\text.txt")
@@ -188,6 +191,7 @@ Public Class FileServicesTests
         File.Delete(Full("out.txt"))
         Assert.Equal(0, BExFileServices.ExecuteBatch("run.sh"))
         Assert.True(File.Exists(Full("out.txt")))
+        Assert.Equal(-1, BExFileServices.ExecuteBatch("missing.sh"))
         Assert.Equal(lCurrent, Directory.GetCurrentDirectory)
         BExFileServices.PushToLocalDirFN(mFolder)
         Assert.Equal(mFolder, Directory.GetCurrentDirectory)
