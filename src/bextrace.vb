@@ -209,21 +209,18 @@ Public Class BExTrace
                 isDirExists = False
             End Try
             Inx += 1
-            ' After the twentieth attempt the temp directory is tried, with numbering restarting
-            ' at 0.
+            ' After the twentieth attempt the temp directory is tried, after the fortieth c:\ and
+            ' after the forty-fifth the user directory; the numbering goes on.
             If Inx > 20 Then
                 'try to config into temp dir
                 iDirRoot = Path.GetTempPath
-                Inx = 0
             End If
             If Inx > 40 Then
                 'try to config into root c: - should have write access, since bex is writen
                 iDirRoot = "c:\"
-                Inx = 0
             End If
             If Inx > 45 Then
                 iDirRoot = BExFileServices.SafeTerminalServerUserDirectory()
-                Inx = 0
             End If
             If Inx > 100 Then
                 MsgBox("Unable to open Trace File")
@@ -635,8 +632,9 @@ Public Class BExTrace
         mDelta = (mCurr - mLast) \ 10000
         ' After a Hold/Go pair, mHold is negative (hold start minus resume time), so paused time
         ' is taken off the running total but not off mDelta. Example: held for 30,000,000 ticks,
-        ' mHold is -30,000,000 and 3000 ms drop out of mStartDelta.
-        mStartDelta = (mCurr - mStart + mHold) \ 10000
+        ' mHold is -30,000,000 and 3000 ms drop out of mStartDelta. During a Hold, mHold still
+        ' holds the hold start, so the time held so far is taken off as well.
+        mStartDelta = (mCurr - mStart + mHold - If(msPerformanceOnHold, mCurr, 0)) \ 10000
         mLast = mCurr
 
         ' The comma just before the point in "00,.00" divides by 1000, so a 2500 ms delta prints
@@ -1040,7 +1038,6 @@ Public Class BExTrace
     End Property
 
     Public Sub TRACE(ByVal iLevel As Byte, ByVal ParamArray iParams() As Object)
-        TraceLevelParam(iLevel, iParams)
         Dim lPrefix As String = ""
         Dim iLen As Integer
         For iLen = 1 To iLevel
