@@ -395,6 +395,8 @@ Public Class BExImageServices
         End If
         Dim iIndex As Int32
         Try
+            ' The name table gives Nothing for a name it does not hold; such a name is parsed below.
+            If Not SAPIconIndex.Contains(iKey) Then Throw New ArgumentOutOfRangeException("iKey")
             iIndex = SAPIconIndex.Item(iKey)
         Catch ex1 As ArgumentOutOfRangeException
             Dim newindex As Int32
@@ -455,8 +457,8 @@ Public Class BExImageServices
             Return Nothing
         End Try
         If ePic Is Nothing Then Return Nothing
-        ' Only icon and bitmap pictures are converted. For any other picture type, both the bitmap
-        ' and the icon stay Nothing and go into the caches as such.
+        ' Only icon and bitmap pictures are converted. Any other picture type returns Nothing and
+        ' caches nothing, as a failed call does.
         If ePic.Type = PICTYPE.PICTYPE_ICON Then
             eLoadedIcon = Icon.FromHandle(New IntPtr(ePic.Handle))
             eBitmap = eLoadedIcon.ToBitmap
@@ -466,6 +468,8 @@ Public Class BExImageServices
             ' is transparent as well.
             eBitmap.MakeTransparent(Color.FromArgb(255, 0, 255))
             eLoadedIcon = Bitmap2Icon(eBitmap)
+        Else
+            Return Nothing
         End If
 
         Try
@@ -626,9 +630,11 @@ Public Class BExImageServices
                 eBitmap = New Bitmap(eFoundfileName)
             Catch ex As Exception
                 ' Only the bitmap is substituted here. The icon is then built from it below, the
-                ' same way as for a readable file.
+                ' same way as for a readable file. Without the icon library there is no substitute,
+                ' and nothing is returned or cached.
                 eBitmap = SAPImage(3)
             End Try
+            If eBitmap Is Nothing Then Return Nothing
             eLoadedIcon = Bitmap2Icon(eBitmap)
         End If
 
@@ -686,6 +692,8 @@ Public Class BExImageServices
             gIconCollection.Add(iKey, eIcon)
         Catch ex As Exception
             WriteException(" UNNECESSARY ", ex)
+            ' A key that is already cached keeps its first image and position.
+            Return SAPImageListIndexByKey(iKey)
         End Try
         gImageList.Images.Add(eImage)
         If Not eIcon Is Nothing Then

@@ -20,6 +20,9 @@ Public Class ImageTests
         Assert.Equal(Color.Blue.ToArgb, CType(BExImageServices.SAPImageByImageListIndex(lPosition), Bitmap).GetPixel(3, 4).ToArgb)
         Assert.Equal(16, BExImageServices.SAPIconByImageListIndex(lPosition).Width)
         Assert.Equal(-1, BExImageServices.SAPImageListIndexByKey("ImageTests.unknown"))
+        Dim lCount As Integer = BExImageServices.ImageList.Images.Count
+        Assert.Equal(lPosition, BExImageServices.AddImage(New Bitmap(16, 16), "ImageTests.own"))
+        Assert.Equal(lCount, BExImageServices.ImageList.Images.Count)
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() BExImageServices.SAPImageByImageListIndex(BExImageServices.ImageList.Images.Count))
         Assert.Throws(Of ArgumentOutOfRangeException)(Function() BExImageServices.SAPIconByImageListIndex(-1))
     End Sub
