@@ -50,14 +50,17 @@ Public NotInheritable Class BExTools
     Public Shared ReadOnly Property ReportDesigner(ByVal iPath As String) As IReportDesigner
         Get
 
-            ' A live instance is reused and iPath is then ignored, as in QueryDesigner.
-            If mReportDesigner Is Nothing OrElse mReportDesigner.IsAlive = False Then
+            ' A live instance is reused and iPath is then ignored, as in QueryDesigner. The local
+            ' holds it, so a collection between the check and the return cannot take it.
+            Dim lReportDesigner As IReportDesigner = Nothing
+            If Not mReportDesigner Is Nothing Then lReportDesigner = CType(mReportDesigner.Target, IReportDesigner)
+            If lReportDesigner Is Nothing Then
 
-                Dim lReportDesigner = CType(GetClassFromAssembly(iPath, cReportDesignerAssemblyFile, cReportDesignerClass), IReportDesigner)
+                lReportDesigner = CType(GetClassFromAssembly(iPath, cReportDesignerAssemblyFile, cReportDesignerClass), IReportDesigner)
                 mReportDesigner = New WeakReference(lReportDesigner)
             End If
 
-            Return CType(mReportDesigner.Target, IReportDesigner)
+            Return lReportDesigner
         End Get
     End Property
 
@@ -65,13 +68,15 @@ Public NotInheritable Class BExTools
         Get
             ' A live instance is reused and iPath is then ignored. Because the reference is weak,
             ' the designer is created again once callers stop holding it.
-            If mQueryDesignerRef Is Nothing OrElse mQueryDesignerRef.IsAlive = False Then
+            Dim lQueryDesigner As IQueryDesigner = Nothing
+            If Not mQueryDesignerRef Is Nothing Then lQueryDesigner = CType(mQueryDesignerRef.Target, IQueryDesigner)
+            If lQueryDesigner Is Nothing Then
 
-                Dim lQueryDesigner = CType(GetClassFromAssembly(iPath, cQueryDesignerAssemblyFile, cQueryDesignerClass), IQueryDesigner)
+                lQueryDesigner = CType(GetClassFromAssembly(iPath, cQueryDesignerAssemblyFile, cQueryDesignerClass), IQueryDesigner)
                 mQueryDesignerRef = New WeakReference(lQueryDesigner)
             End If
 
-            Return CType(mQueryDesignerRef.Target, IQueryDesigner)
+            Return lQueryDesigner
         End Get
     End Property
 

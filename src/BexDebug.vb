@@ -7,15 +7,15 @@ Imports Microsoft.VisualBasic
 Module BexDebug
 
     <System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential)> Public Structure OSVERSIONINFO
-        Dim dwOSVersionInfoSize As Long
-        Dim dwMajorVersion As Long
-        Dim dwMinorVersion As Long
-        Dim dwBuildNumber As Long
-        Dim dwPlatformId As Long
-        Public szCSDVersion() As String
+        Dim dwOSVersionInfoSize As Integer
+        Dim dwMajorVersion As Integer
+        Dim dwMinorVersion As Integer
+        Dim dwBuildNumber As Integer
+        Dim dwPlatformId As Integer
+        <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.ByValTStr, SizeConst:=128)> Public szCSDVersion As String
     End Structure
 
-    Public Declare Function GetVersionEx Lib "kernel32" Alias "GetVersionExA" (ByVal lpVersionInformation As OSVERSIONINFO) As Long
+    Public Declare Function GetVersionEx Lib "kernel32" Alias "GetVersionExA" (ByRef lpVersionInformation As OSVERSIONINFO) As Integer
 
     Private gStartTime As Date
     Private gOldMousePointer As Short
