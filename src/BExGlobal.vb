@@ -1,7 +1,6 @@
 Imports System.Drawing
 Imports System.IO
 Imports System.Web.HttpUtility
-Imports webDynproNet
 
 ''' <summary>
 ''' COM clients create this class through this fixed ProgId, so renaming the class or namespace does

@@ -1,7 +1,3 @@
-Imports Microsoft.VisualStudio.VSConstants
-Imports Microsoft.VisualStudio.Shell.Interop
-Imports Microsoft.VisualStudio.Interop
-
 Partial Public Class BExIcons
 
 

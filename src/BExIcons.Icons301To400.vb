@@ -1,5 +1,3 @@
-Imports com.sap.bi.et.common.util.MimeTypeUtils
-
 Partial Public Class BExIcons
     ''' <summary>
     ''' set icon a minus b
