@@ -646,17 +646,16 @@ Partial Public Class BExIcons
         ' New Bitmap(img) gives a 32-bit ARGB bitmap. SetPixel accepts this format even when the
         ' source image uses an indexed pixel format, where SetPixel would throw.
         Dim bMP As Bitmap = New Bitmap(img)
-        ' Despite its name, x is the row (the y coordinate passed to SetPixel). Rows 12 to 15 are
-        ' the bottom four rows of a 16-pixel-high icon.
-        For x As Integer = 12 To 15
+        ' Rows 12 to 15 are the bottom four rows of a 16-pixel-high icon.
+        For y As Integer = 12 To 15
             ' Columns 1 to 14 get the colour: 14 pixels per row over 4 rows, 56 pixels in total.
-            For i As Integer = 1 To 14
-                bMP.SetPixel(i, x, iColor)
+            For x As Integer = 1 To 14
+                bMP.SetPixel(x, y, iColor)
             Next
             ' Columns 0 and 15 of the same rows become transparent, so the bar stops one pixel
             ' short of each side. That is 8 pixels over the 4 rows.
-            bMP.SetPixel(0, x, Color.Transparent)
-            bMP.SetPixel(15, x, Color.Transparent)
+            bMP.SetPixel(0, y, Color.Transparent)
+            bMP.SetPixel(15, y, Color.Transparent)
         Next
         ' Assigning back to the same index keeps every cached index value pointing at the
         ' recoloured image.
