@@ -457,7 +457,7 @@ Public Class BExFileServices
         Try
             PushToLocalDirFN(ExtractPath((iFilename)))
 
-            mfn = iFilename + Chr(32) + iArgs
+            mfn = iFilename + cFileSpace + iArgs
             If iMaskByQuotes Then
                 ' Quoted name, one space, then the arguments. Empty arguments leave a trailing
                 ' space.

@@ -12,7 +12,7 @@ Namespace BExCommitData
                 Value = mValue
             End Get
             Set(ByVal Value As String)
-                If mState = 0 Then
+                If mState = IUndoable.EnumState.Unset Then
                     mValue = Value
                     mOrigValue = Value
                     mState = IUndoable.EnumState.Original
@@ -60,7 +60,7 @@ Namespace BExCommitData
                 Value = mValue
             End Get
             Set(ByVal Value As Integer)
-                If mState = 0 Then
+                If mState = IUndoable.EnumState.Unset Then
                     mValue = Value
                     mOrigValue = Value
                     mState = IUndoable.EnumState.Original
@@ -102,7 +102,7 @@ Namespace BExCommitData
                 Value = mValue
             End Get
             Set(ByVal Value As DataRow)
-                If mState = 0 Then
+                If mState = IUndoable.EnumState.Unset Then
                     mValue = Value
                     mOrigValue = Value
                     mState = IUndoable.EnumState.Original
