@@ -20,24 +20,20 @@ Public Class HandlePixel
    End Function
 
    Public Shared Function TwipsToPixelsY(ByVal twips As Double) As Double
-      Dim y As Single = _graphics.DpiY
       ' At 96 DPI, 1440 twips (one inch) gives 96 pixels.
-      Return CType((twips * y / 1440.0!), Double)
+      Return twips * _graphics.DpiY / TWIPS_PER_INCH
    End Function
 
    Public Shared Function TwipsToPixelsX(ByVal twips As Double) As Double
-      Dim x As Single = _graphics.DpiX
-      Return CType((twips * x / 1440.0!), Double)
+      Return twips * _graphics.DpiX / TWIPS_PER_INCH
    End Function
 
    Public Shared Function PixelsToTwipsY(ByVal pixels As Double) As Double
-      Dim y As Single = _graphics.DpiY
-      Return CType((pixels * 1440.0! / y), Double)
+      Return pixels * TWIPS_PER_INCH / _graphics.DpiY
    End Function
 
    Public Shared Function PixelsToTwipsX(ByVal pixels As Double) As Double
-      Dim x As Single = _graphics.DpiX
-      Return CType((pixels * 1440.0! / x), Double)
+      Return pixels * TWIPS_PER_INCH / _graphics.DpiX
    End Function
 
 End Class
