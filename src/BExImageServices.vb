@@ -214,11 +214,11 @@ Public Class BExImageServices
         If SAPIcon(iKey, iBackColor) Is Nothing Then
             Return Nothing
         Else
-            Dim iIndex As Object = gBitmapCollection.Item(iKey)
-            If iIndex Is Nothing Then
+            Dim eImage As Object = gBitmapCollection.Item(iKey)
+            If eImage Is Nothing Then
                 Return Nothing
             Else
-                Return CType(iIndex, Image)
+                Return CType(eImage, Image)
             End If
         End If
     End Function
@@ -252,7 +252,7 @@ Public Class BExImageServices
     Shared Function SAPImageListIndex(ByVal iSAPIndex As Int32, Optional ByVal iBackColor As Int32 = -1) As Int32
         ' Loads the entry first so its key→position mapping exists before the lookup below. The
         ' back colour is not used for this load.
-        Dim x As Image = SAPImage(iSAPIndex, -1)
+        SAPImage(iSAPIndex, -1)
         Try
             Dim eKey As String = CType(gIconSAPKeys(iSAPIndex.ToString), String)
             If eKey IsNot Nothing And eKey <> "" Then
@@ -393,11 +393,11 @@ Public Class BExImageServices
         If BExFileServices.IsBWURN(iKey) Then
             Return FileLoadIconSafe(iKey, iBackColor)
         End If
-        Dim iIndex As Int32
+        Dim eIndex As Int32
         Try
             ' The name table gives Nothing for a name it does not hold; such a name is parsed below.
             If Not SAPIconIndex.Contains(iKey) Then Throw New ArgumentOutOfRangeException("iKey")
-            iIndex = SAPIconIndex.Item(iKey)
+            eIndex = SAPIconIndex.Item(iKey)
         Catch ex1 As ArgumentOutOfRangeException
             Dim newindex As Int32
             ' A key of the form "K" plus digits, as built by FakeIconKey, is turned back into its
@@ -429,7 +429,7 @@ Public Class BExImageServices
             End If
             Return SAPLoadIcon(newindex, iKey, -1)
         End Try
-        Return SAPLoadIcon(iIndex, iKey, iBackColor)
+        Return SAPLoadIcon(eIndex, iKey, iBackColor)
     End Function
     ''' <summary>
     ''' Loads one entry of the icon library by number and caches it under iKey in six tables at
@@ -502,14 +502,14 @@ Public Class BExImageServices
     ''' returns before caching.
     ''' </summary>
     Friend Shared Function SAPLoadIconIfNeededReturningIndex(ByVal iSAPIndex As Int32, ByVal iKey As String) As Integer
-        Dim iIndex As Int32
+        Dim eIndex As Int32
         Try
-            Dim x As Object = gImageListKeyToIndexCollection.Item(iKey)
-            If x <> Nothing Then Return CType(x, Int32)
+            Dim eCachedIndex As Object = gImageListKeyToIndexCollection.Item(iKey)
+            If eCachedIndex <> Nothing Then Return CType(eCachedIndex, Int32)
         Catch ex As Exception
         End Try
-        SAPLoadIcon(iSAPIndex, iKey, , iIndex)
-        Return iIndex
+        SAPLoadIcon(iSAPIndex, iKey, , eIndex)
+        Return eIndex
     End Function
     ''' <summary>
     ''' Loads a bwgif image from disk once and caches it under the full URN. An unreadable file
@@ -533,7 +533,6 @@ Public Class BExImageServices
         WriteLine("$ Accessing Icon from " + iBWURN + "->" + eFoundfileName)
         ' The counter only moves downward, by one per file load that gets past the cache check.
         mFileImageIndex -= 1
-        Dim iIndex As Int32 = mFileImageIndex
         Dim eBitmap As Bitmap
         'Lade bitmap und Icon
         If eFoundfileName.EndsWith(".ico") Then
@@ -610,7 +609,6 @@ Public Class BExImageServices
 
         'Makeup new image index
         mFileImageIndex -= 1
-        Dim iIndex As Int32 = mFileImageIndex
         Dim eBitmap As Bitmap
 
         'Load bitmap and icon
@@ -684,18 +682,17 @@ Public Class BExImageServices
         ' itself goes into the cache and the list, so the caller should not dispose it afterwards.
         ' An empty key is replaced by a generated one, so the same bitmap added twice without a
         ' key gets two positions.
-        Dim eImage As Bitmap = iImage
         Dim eIcon As Icon = Bitmap2Icon(iImage)
         If iKey = String.Empty Then iKey = BExGUID.GetGuid25()
         Try
-            gBitmapCollection.Add(iKey, eImage)
+            gBitmapCollection.Add(iKey, iImage)
             gIconCollection.Add(iKey, eIcon)
         Catch ex As Exception
             WriteException(" UNNECESSARY ", ex)
             ' A key that is already cached keeps its first image and position.
             Return SAPImageListIndexByKey(iKey)
         End Try
-        gImageList.Images.Add(eImage)
+        gImageList.Images.Add(iImage)
         If Not eIcon Is Nothing Then
             gIconList.Images.Add(eIcon)
         Else
