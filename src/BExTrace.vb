@@ -64,7 +64,7 @@ Public Class BExTrace
     ''' <summary>
     ''' The synchronized wrapper makes each single Enqueue, Dequeue or Count call thread-safe.
     ''' </summary>
-    Private Shared mTRaceQueue As Queue = Queue.Synchronized(New Queue)
+    Private Shared mTraceQueue As Queue = Queue.Synchronized(New Queue)
 
 #End Region
 
@@ -167,14 +167,14 @@ Public Class BExTrace
 
     'Helper that configures the Tracing environment
     Public Shared Sub OpenTraceListener(ByVal iFilepref As String, ByVal iDirRoot As String)
-        Dim mMyTWTL As Diagnostics.TextWriterTraceListener
-        Dim mFileName As String
+        Dim lListener As Diagnostics.TextWriterTraceListener
+        Dim lFileName As String
         Dim isDirExists As Boolean
-        Dim _TraceFN As String
-        _TraceFN = iFilepref.ToLower
+        Dim lTraceFN As String
+        lTraceFN = iFilepref.ToLower
         ' The name becomes the lowercased prefix plus _yyyyMMdd_hhmm. hh is a 12-hour hour without
         ' an AM/PM marker.
-        _TraceFN = _TraceFN + "_" + Date.Now.ToString("yyyyMMdd_hhmm")
+        lTraceFN = lTraceFN + "_" + Date.Now.ToString("yyyyMMdd_hhmm")
         isDirExists = False
         ' Every trace write is flushed at once, so the file holds each line as soon as it is
         ' written.
@@ -188,18 +188,18 @@ Public Class BExTrace
                 ' that throws moves on to the next number.
                 If Inx >= 2 Then
                     If (Directory.Exists(iDirRoot)) Then
-                        mFileName = iDirRoot + _TraceFN + Inx.ToString + ".txt"
-                        mMyTWTL = New Diagnostics.TextWriterTraceListener(mFileName)
-                        System.Diagnostics.Trace.Listeners.Add(mMyTWTL)
+                        lFileName = iDirRoot + lTraceFN + Inx.ToString + ".txt"
+                        lListener = New Diagnostics.TextWriterTraceListener(lFileName)
+                        System.Diagnostics.Trace.Listeners.Add(lListener)
                         isDirExists = True
                     Else
                         isDirExists = False
                     End If
                 Else
                     If (Directory.Exists(iDirRoot)) Then
-                        mFileName = iDirRoot + _TraceFN + ".txt"
-                        mMyTWTL = New Diagnostics.TextWriterTraceListener(mFileName)
-                        System.Diagnostics.Trace.Listeners.Add(mMyTWTL)
+                        lFileName = iDirRoot + lTraceFN + ".txt"
+                        lListener = New Diagnostics.TextWriterTraceListener(lFileName)
+                        System.Diagnostics.Trace.Listeners.Add(lListener)
                         isDirExists = True
                     Else
                         isDirExists = False
@@ -306,27 +306,27 @@ Public Class BExTrace
     End Sub
 
     Private Shared Function GetSystemDirectoryInfo() As String
-        Dim myTmp As New StringBuilder
-        myTmp.Append("-----System Directory Information " + vbCrLf)
+        Dim lSB As New StringBuilder
+        lSB.Append("-----System Directory Information " + vbCrLf)
         Dim lEnum As Environment.SpecialFolder
         For Each lEnum In [Enum].GetValues(GetType(Environment.SpecialFolder))
-            myTmp.Append(lEnum.ToString + "=")
+            lSB.Append(lEnum.ToString + "=")
             ' Each special folder is read on its own, so one failure records its message and the
             ' remaining folders are still listed.
             Try
-                myTmp.Append(Environment.GetFolderPath(lEnum) + vbCrLf)
+                lSB.Append(Environment.GetFolderPath(lEnum) + vbCrLf)
             Catch lex As Exception
-                myTmp.Append("Not available " + lex.Message + vbCrLf)
+                lSB.Append("Not available " + lex.Message + vbCrLf)
             End Try
         Next
-        myTmp.Append("Derived information: ")
-        myTmp.Append("Safe (Terminal Server) User Directory= " + BExFileServices.SafeTerminalServerUserDirectory() + vbCrLf)
+        lSB.Append("Derived information: ")
+        lSB.Append("Safe (Terminal Server) User Directory= " + BExFileServices.SafeTerminalServerUserDirectory() + vbCrLf)
         Try
-            myTmp.Append("Homedrive=" + Environment.GetEnvironmentVariable("HOMEDRIVE") + vbCrLf)
+            lSB.Append("Homedrive=" + Environment.GetEnvironmentVariable("HOMEDRIVE") + vbCrLf)
         Catch lex As Exception
-            myTmp.Append("Homedrive not available " + lex.Message + vbCrLf)
+            lSB.Append("Homedrive not available " + lex.Message + vbCrLf)
         End Try
-        Return myTmp.ToString
+        Return lSB.ToString
     End Function
 
     Private Shared Sub OutputLocalizationInfo()
@@ -395,16 +395,16 @@ Public Class BExTrace
     End Function
 
     Private Shared Function GetLocalizationInfo() As String
-        Dim dummy As New StringWriter
-        dummy.Write("-----Localization Information (Current Thread) " + vbCrLf)
-        Call LCIDLine(dummy, Nothing, True)
-        dummy.WriteLine("CurrentCulture:")
+        Dim lSW As New StringWriter
+        lSW.Write("-----Localization Information (Current Thread) " + vbCrLf)
+        Call LCIDLine(lSW, Nothing, True)
+        lSW.WriteLine("CurrentCulture:")
         Dim cultVar As System.Globalization.CultureInfo = System.Threading.Thread.CurrentThread.CurrentCulture
-        LCIDLine(dummy, cultVar)
+        LCIDLine(lSW, cultVar)
         cultVar = System.Threading.Thread.CurrentThread.CurrentUICulture
-        dummy.WriteLine("CurrentUICulture:")
-        Call LCIDLine(dummy, cultVar)
-        Return (dummy.GetStringBuilder.ToString)
+        lSW.WriteLine("CurrentUICulture:")
+        Call LCIDLine(lSW, cultVar)
+        Return (lSW.GetStringBuilder.ToString)
     End Function
 
     Private Shared Sub LCIDLine(ByVal ls As StringWriter, ByVal ci As Globalization.CultureInfo, Optional ByVal iHead As Boolean = False)
@@ -427,32 +427,32 @@ Public Class BExTrace
 
 
     Private Shared Function GetLocalizationSystemInfoFull() As String
-        Dim SB As New StringWriter
-        SB.Write(GetLocalizationInfo())
-        SB.Write("-----Localization System Information " + vbCrLf)
-        Call LCIDLine(SB, Nothing, True)
-        SB.WriteLine("All")
-        Call LCIDLine(SB, Nothing, True)
+        Dim lSW As New StringWriter
+        lSW.Write(GetLocalizationInfo())
+        lSW.Write("-----Localization System Information " + vbCrLf)
+        Call LCIDLine(lSW, Nothing, True)
+        lSW.WriteLine("All")
+        Call LCIDLine(lSW, Nothing, True)
         Dim ciVar As Globalization.CultureInfo
         For Each ciVar In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.AllCultures)
-            Call LCIDLine(SB, ciVar)
+            Call LCIDLine(lSW, ciVar)
         Next
-        SB.WriteLine("Neutral")
-        Call LCIDLine(SB, Nothing, True)
+        lSW.WriteLine("Neutral")
+        Call LCIDLine(lSW, Nothing, True)
         For Each ciVar In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.NeutralCultures)
-            Call LCIDLine(SB, ciVar)
+            Call LCIDLine(lSW, ciVar)
         Next
-        SB.WriteLine("Win32")
-        Call LCIDLine(SB, Nothing, True)
+        lSW.WriteLine("Win32")
+        Call LCIDLine(lSW, Nothing, True)
         For Each ciVar In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.InstalledWin32Cultures)
-            Call LCIDLine(SB, ciVar)
+            Call LCIDLine(lSW, ciVar)
         Next
-        SB.WriteLine("Specific")
-        Call LCIDLine(SB, Nothing, True)
+        lSW.WriteLine("Specific")
+        Call LCIDLine(lSW, Nothing, True)
         For Each ciVar In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures)
-            Call LCIDLine(SB, ciVar)
+            Call LCIDLine(lSW, ciVar)
         Next
-        Return (SB.GetStringBuilder.ToString)
+        Return (lSW.GetStringBuilder.ToString)
     End Function
 
 
@@ -687,7 +687,7 @@ Public Class BExTrace
     ''' <param name="us">string to be traced</param>
     ''' <remarks></remarks>
     Public Shared Sub Write(ByVal us As String, ByVal iMinReqTraceLevel As TraceLevel)
-        ' Unlike Write(TraceLevel, String), this overload skips mTRaceQueue and writes straight to
+        ' Unlike Write(TraceLevel, String), this overload skips mTraceQueue and writes straight to
         ' the listeners, so its text can appear ahead of text still waiting in the queue.
         If CType(TrcApp.Level, Integer) >= CType(iMinReqTraceLevel, Integer) Then
             If msIsHead Then System.Diagnostics.Trace.Write(AddPerfInfo() + AddThreadInfo())
@@ -698,7 +698,7 @@ Public Class BExTrace
     End Sub
 
     ''' <summary>
-    ''' Goes through mTRaceQueue. Only the parameter order tells this overload apart from
+    ''' Goes through mTraceQueue. Only the parameter order tells this overload apart from
     ''' Write(String, TraceLevel), which writes directly.
     ''' </summary>
     Public Shared Sub Write(ByVal iMinReqTraceLevel As TraceLevel, ByVal us As String)
@@ -761,7 +761,7 @@ Public Class BExTrace
     End Sub
 
     ''' <summary>
-    ''' Output waits in mTRaceQueue until a call arrives on a thread where Application.MessageLoop
+    ''' Output waits in mTraceQueue until a call arrives on a thread where Application.MessageLoop
     ''' is true. That call first drains the queue in arrival order, then writes its own text.
     ''' MessageLoop is per thread, so text from threads without a message loop stays queued until
     ''' such a call comes.
@@ -769,28 +769,28 @@ Public Class BExTrace
     Private Shared Sub InternalWriteTrace(ByVal iStr As String)
         If Application.MessageLoop Then
             'Write from Queue
-            While mTRaceQueue.Count > 0
-                System.Diagnostics.Trace.Write(CStr(mTRaceQueue.Dequeue()))
+            While mTraceQueue.Count > 0
+                System.Diagnostics.Trace.Write(CStr(mTraceQueue.Dequeue()))
             End While
             System.Diagnostics.Trace.Write(iStr)
             Exit Sub
         End If
-        mTRaceQueue.Enqueue(iStr)
+        mTraceQueue.Enqueue(iStr)
         Exit Sub
     End Sub
 
     Private Shared Sub InternalWriteLineTrace(ByVal iStr As String)
         If Application.MessageLoop Then
             'Write from Queue
-            While mTRaceQueue.Count > 0
-                System.Diagnostics.Trace.Write(CStr(mTRaceQueue.Dequeue()))
+            While mTraceQueue.Count > 0
+                System.Diagnostics.Trace.Write(CStr(mTraceQueue.Dequeue()))
             End While
             System.Diagnostics.Trace.WriteLine(iStr)
             Exit Sub
         End If
         ' Queued text gets its CRLF here, matching the Trace.WriteLine used once a message loop is
         ' running.
-        mTRaceQueue.Enqueue(iStr + vbCrLf)
+        mTraceQueue.Enqueue(iStr + vbCrLf)
         Exit Sub
     End Sub
 
@@ -960,7 +960,7 @@ Public Class BExTrace
         If TrcApp.TraceInfo Then
             Dim lPrefix As String = ""
             ' Adds one tab per level. Output goes straight to the listeners, not through
-            ' mTRaceQueue, and needs TrcApp at Info.
+            ' mTraceQueue, and needs TrcApp at Info.
             For j As Integer = 1 To iLevel
                 lPrefix = lPrefix + Tab
             Next
@@ -990,33 +990,33 @@ Public Class BExTrace
     Friend Shared gActiveComponent As String
 
     Public Shared Sub SetActiveComponent(ByRef iName As String, ByRef iVersion As String)
-        Dim dummyName As String
+        Dim lDisplayName As String
         ' Writes only when the component changes, so repeated calls with the same name are silent.
         ' Known short codes get a display name; others appear as given.
         If gActiveComponent <> iName Then
             gActiveComponent = iName
             Select Case iName
                 Case "XLA"
-                    dummyName = "Excel-AddIn"
+                    lDisplayName = "Excel-AddIn"
                 Case "QED"
-                    dummyName = "Query Designer"
+                    lDisplayName = "Query Designer"
                 Case "SEL"
-                    dummyName = "Selector"
+                    lDisplayName = "Selector"
                 Case "OSD"
-                    dummyName = "Open/Save-Dialog"
+                    lDisplayName = "Open/Save-Dialog"
                 Case "MAP"
-                    dummyName = "Map"
+                    lDisplayName = "Map"
                 Case "PUB"
-                    dummyName = "Web-Publisher"
+                    lDisplayName = "Web-Publisher"
                 Case "WIZ"
-                    dummyName = "Publisher-Wizard"
+                    lDisplayName = "Publisher-Wizard"
                 Case "WAD"
-                    dummyName = "Web Application Designer"
+                    lDisplayName = "Web Application Designer"
                 Case Else
-                    dummyName = iName
+                    lDisplayName = iName
             End Select
             Write(vbCrLf)
-            Write("Component " + dummyName + "(Version " + iVersion + ") active at " & Today & Space(1) & TimeOfDay & vbCrLf)
+            Write("Component " + lDisplayName + "(Version " + iVersion + ") active at " & Today & Space(1) & TimeOfDay & vbCrLf)
             Write(vbCrLf)
         End If
     End Sub
@@ -1039,15 +1039,13 @@ Public Class BExTrace
 
     Public Sub TRACE(ByVal iLevel As Byte, ByVal ParamArray iParams() As Object)
         Dim lPrefix As String = ""
-        Dim iLen As Integer
-        For iLen = 1 To iLevel
+        Dim lInx As Integer
+        For lInx = 1 To iLevel
             lPrefix = lPrefix + Tab
         Next
         Write(gActiveComponent + (": ") + lPrefix)
-        Dim iLF As Integer = LBound(iParams)
-        Dim iUF As Integer = UBound(iParams)
-        For iLen = iLF To iUF
-            Write(CStr(iParams(iLen)) + Tab)
+        For lInx = LBound(iParams) To UBound(iParams)
+            Write(CStr(iParams(lInx)) + Tab)
         Next
         Write(vbCrLf)
     End Sub
