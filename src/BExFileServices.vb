@@ -354,12 +354,12 @@ Public Class BExFileServices
         ' Opened for reading only, so a read-only file or one that another reader holds can be read.
         ' An empty file gives a zero-length array.
         mystream = New System.IO.FileStream(iFullname, IO.FileMode.Open, IO.FileAccess.Read)
-        Dim iByteArr(mystream.Length() - 1) As Byte
+        Dim lByteArr(mystream.Length() - 1) As Byte
 
-        mystream.Read(iByteArr, 0, mystream.Length())
+        mystream.Read(lByteArr, 0, mystream.Length())
         mystream.Close()
 
-        FileToByteArrFN = iByteArr
+        FileToByteArrFN = lByteArr
     End Function
 
     Public Shared Sub ByteArrToString(ByVal fn As String, ByVal iByteArr() As Byte)
@@ -438,7 +438,7 @@ Public Class BExFileServices
             Else
                 QuotedFile = ResolveFilename(fn)
             End If
-            Return ExceuteProcess(QuotedFile, 30000)
+            Return ExecuteProcess(QuotedFile, 30000)
         Catch ex As Exception
             BExTrace.WriteException("ExecutePath", ex)
             Return -1
@@ -452,22 +452,22 @@ Public Class BExFileServices
     ' fullfn ist ausgeliefert mit abschluesseden Wracks;  protected: intern nach Pfaden aufbauen
     Public Shared Function ExecuteBatchFN(ByVal iFilename As String, Optional ByVal iArgs As String = "", Optional ByVal iMaskByQuotes As Boolean = True, Optional ByVal iTimeoutMillisec As Integer = 5000) As Integer
         ' Erst einen Pfadstack anlegen
-        Dim mfn As String = ""
+        Dim lCommand As String = ""
         Dim retVal As Integer
         Try
             PushToLocalDirFN(ExtractPath((iFilename)))
 
-            mfn = iFilename + cFileSpace + iArgs
+            lCommand = iFilename + cFileSpace + iArgs
             If iMaskByQuotes Then
                 ' Quoted name, one space, then the arguments. Empty arguments leave a trailing
                 ' space.
-                mfn = cQuatesinFile + iFilename + cQuatesinFile + cFileSpace + iArgs
+                lCommand = cQuatesinFile + iFilename + cQuatesinFile + cFileSpace + iArgs
             Else
-                mfn = iFilename + cFileSpace + iArgs
+                lCommand = iFilename + cFileSpace + iArgs
             End If
-            retVal = ExceuteProcess(mfn, iTimeoutMillisec)
+            retVal = ExecuteProcess(lCommand, iTimeoutMillisec)
         Catch ioExc As FileNotFoundException
-            BExTrace.WriteException("$ File not found:" + mfn, ioExc)
+            BExTrace.WriteException("$ File not found:" + lCommand, ioExc)
             ' A missing program gives -1 instead of an exception. Other failures are traced and
             ' rethrown.
             Return -1
@@ -536,7 +536,7 @@ Public Class BExFileServices
         Dim myarr As ArrayList
         Dim mystr As String
         myarr = BExDirectoryServices.GetFiles(ifromDirectoryFN, "*.*", iRecursive, 0)
-        Dim iFileInfo As System.IO.FileInfo
+        Dim lFileInfo As System.IO.FileInfo
 
         CreatePathFN(iToDirectoryFN)
         For Each mystr In myarr
@@ -544,7 +544,7 @@ Public Class BExFileServices
                 Try
                     ' Clears read-only so the overwriting copy below can succeed. A missing target
                     ' file is expected on the first sync and is ignored.
-                    File.SetAttributes(mCreateFile2(ifromDirectoryFN, iToDirectoryFN, mystr), IO.FileAttributes.Normal)
+                    File.SetAttributes(FileInOtherDirectory(ifromDirectoryFN, iToDirectoryFN, mystr), IO.FileAttributes.Normal)
 
                 Catch x As FileNotFoundException
                     ' do nothing, just overwrite
@@ -556,21 +556,21 @@ Public Class BExFileServices
                 End Try
 
 
-                iFileInfo = New System.IO.FileInfo(mystr)
+                lFileInfo = New System.IO.FileInfo(mystr)
                 If BExTrace.TrcApp.TraceInfo Then
-                    System.Diagnostics.Trace.Assert(iFileInfo.FullName.StartsWith(ifromDirectoryFN))
+                    System.Diagnostics.Trace.Assert(lFileInfo.FullName.StartsWith(ifromDirectoryFN))
                 End If
                 ' The target name is the source full name minus the source prefix. Example: from
                 ' "C:\a\" with file "C:\a\sub\x.txt" gives to + "sub\x.txt". So ifromDirectoryFN
                 ' must match the listed names' prefix exactly, including case and the trailing
                 ' separator.
-                File.Copy(mystr, iToDirectoryFN & iFileInfo.FullName.Substring(ifromDirectoryFN.Length), True)
+                File.Copy(mystr, iToDirectoryFN & lFileInfo.FullName.Substring(ifromDirectoryFN.Length), True)
             Catch x As System.IO.DirectoryNotFoundException
                 ' A subfolder missing in the target is created from the file's parent path, and
                 ' the copy is retried once.
-                AssurePathExistsFN(ExtractPathFull(iToDirectoryFN & iFileInfo.FullName.Substring(ifromDirectoryFN.Length)))
+                AssurePathExistsFN(ExtractPathFull(iToDirectoryFN & lFileInfo.FullName.Substring(ifromDirectoryFN.Length)))
                 Try
-                    File.Copy(mystr, iToDirectoryFN & iFileInfo.FullName.Substring(ifromDirectoryFN.Length), True)
+                    File.Copy(mystr, iToDirectoryFN & lFileInfo.FullName.Substring(ifromDirectoryFN.Length), True)
                 Catch ex As Exception
                     ' Failures go into oArrrayWithProblems only when the caller passed a list.
                     ' Otherwise they are only traced.
@@ -607,7 +607,7 @@ Public Class BExFileServices
     ''' Swaps the leading folder. Example: idir1 "C:\a\", ifn1 "C:\a\x\y.txt" and idir2 "D:\b\" give
     ''' "D:\b\x\y.txt". ifn1 must start with idir1.
     ''' </summary>
-    Private Shared Function mCreateFile2(ByVal idir1 As String, ByVal idir2 As String, ByVal ifn1 As String) As String
+    Private Shared Function FileInOtherDirectory(ByVal idir1 As String, ByVal idir2 As String, ByVal ifn1 As String) As String
         Return idir2 + ifn1.Substring(idir1.Length)
     End Function
 
@@ -660,7 +660,7 @@ Public Class BExFileServices
         ' GetFiles.
         CreatePathFN(iToDirectoryFN)
         For Each mystr In myarr
-            Dim myStr2 As String = mCreateFile2(ifromDirectoryFN, iToDirectoryFN, mystr)
+            Dim myStr2 As String = FileInOtherDirectory(ifromDirectoryFN, iToDirectoryFN, mystr)
             Dim compres As Integer = CompareFiles(mystr, myStr2)
             If compres <> 0 Then
                 If Not iTWLog Is Nothing Then
@@ -675,7 +675,7 @@ Public Class BExFileServices
         myarr = BExDirectoryServices.GetFiles(iToDirectoryFN, "*", iRecursive, 0)
 
         For Each mystr In myarr
-            Dim myStr2 As String = mCreateFile2(iToDirectoryFN, ifromDirectoryFN, mystr)
+            Dim myStr2 As String = FileInOtherDirectory(iToDirectoryFN, ifromDirectoryFN, mystr)
             Dim compres As Integer = CompareFiles(mystr, myStr2)
             If compres < 0 Then
                 If Not iTWLog Is Nothing Then
@@ -863,22 +863,22 @@ Public Class BExFileServices
 
         ' The last '.' or separator decides. If a separator comes last, the dot belongs to a
         ' folder: "dir.v1\file" gives "dir.v1\file.txt".
-        Dim iStartOfOldExtension As Integer = iFileName.LastIndexOfAny(New Char() {CChar("."), BExFileServices.cDirSep})
+        Dim lStartOfOldExtension As Integer = iFileName.LastIndexOfAny(New Char() {"."c, BExFileServices.cDirSep})
 
-        If iStartOfOldExtension = -1 OrElse iFileName(iStartOfOldExtension) = BExFileServices.cDirSep Then
+        If lStartOfOldExtension = -1 OrElse iFileName(lStartOfOldExtension) = BExFileServices.cDirSep Then
             ' no extensions yet
             Return iFileName & iNewExtension
         End If
 
         ' A name starting with its only dot, like ".cfg", is traced and returned unchanged.
-        If iStartOfOldExtension = 0 Then
+        If lStartOfOldExtension = 0 Then
             '' illegal filename
             BExTrace.WriteLine("$ Bad Filename : " & iFileName)
             Return iFileName
         End If
 
         ' "a.b" with "txt" gives "a.txt". The result uses "\" throughout.
-        Return iFileName.Substring(0, iStartOfOldExtension) & iNewExtension
+        Return iFileName.Substring(0, lStartOfOldExtension) & iNewExtension
     End Function
     ''' <summary>
     ''' consequent path would be consequently be forced separator
@@ -895,20 +895,20 @@ Public Class BExFileServices
 
         RectifyDirSep(FileName)
 
-        Dim iStartOfExtension As Integer = FileName.LastIndexOfAny(New Char() {CChar("."), BExFileServices.cDirSep})
+        Dim lStartOfExtension As Integer = FileName.LastIndexOfAny(New Char() {"."c, BExFileServices.cDirSep})
 
-        If iStartOfExtension = -1 OrElse FileName(iStartOfExtension) = BExFileServices.cDirSep Then
+        If lStartOfExtension = -1 OrElse FileName(lStartOfExtension) = BExFileServices.cDirSep Then
             ' no extensions
             Return FileName
         End If
 
-        If iStartOfExtension = 0 Then
+        If lStartOfExtension = 0 Then
             '' illegal filename
             BExTrace.WriteLine("$ Bad Filename : " & FileName)
             Return FileName
         End If
         ' extensions start with dot.
-        Return FileName.Substring(0, iStartOfExtension)
+        Return FileName.Substring(0, lStartOfExtension)
     End Function
 
     Public Shared Function BWFNgifToURN(ByVal gifname As String) As String
@@ -1068,17 +1068,15 @@ Public Class BExFileServices
     Private Shared keytempno As Integer = 0
 
     Public Shared Function GetScratchFilename(Optional ByVal extension As String = ".html") As String
-        Dim lkeyno As Integer
         ' Interlocked.Increment gives each caller a distinct number across threads. "{0,3:#}" pads
         ' to width 3 with spaces, which become zeros: 7 gives "007", while 1234 stays "1234".
-        Threading.Interlocked.Exchange(lkeyno, Threading.Interlocked.Increment(keyscratchno))
+        Dim lkeyno As Integer = Threading.Interlocked.Increment(keyscratchno)
         Return "scratch/scratch" + String.Format("{0,3:#}", lkeyno).Replace(" ", "0") + extension
     End Function
 
     Public Shared Function GetSessionFilename(Optional ByVal extension As String = ".html") As String
         ' Thread-save number
-        Dim lkeyno As Integer
-        Threading.Interlocked.Exchange(lkeyno, Threading.Interlocked.Increment(keysessionno))
+        Dim lkeyno As Integer = Threading.Interlocked.Increment(keysessionno)
         Return "scratch/session_" + String.Format("{0,3:#}", lkeyno).Replace(" ", "0") + extension
     End Function
 
@@ -1131,9 +1129,9 @@ Public Class BExFileServices
     Public Shared Function IsTerminalServer() As Boolean
         ' Bestimmt alles, was unter Terminalserver laeuft, als Terminalserver -- gemeint sind Negativausprägungen
         Try
-            Dim foo As String = BExRegistryServices.GetEnvironmentVariableThrowing("TerminalServer")
+            Dim lTerminalServer As String = BExRegistryServices.GetEnvironmentVariableThrowing("TerminalServer")
             ' Any value other than empty, "0" or "false" in any case counts as a terminal server.
-            If Not foo = String.Empty AndAlso Not foo = "0" AndAlso Not foo.ToLower = "false" Then
+            If Not lTerminalServer = String.Empty AndAlso Not lTerminalServer = "0" AndAlso Not lTerminalServer.ToLower = "false" Then
                 Return True
             End If
         Catch
@@ -1189,7 +1187,7 @@ Public Class BExFileServices
         Return iString
     End Function
 
-    Private Shared Function ExceuteProcess(ByVal iFilename As String, Optional ByVal iTimeoutMillisec As Integer = 5000) As Integer
+    Private Shared Function ExecuteProcess(ByVal iFilename As String, Optional ByVal iTimeoutMillisec As Integer = 5000) As Integer
         ' With Wait set, Shell returns 0 when the process exits within the timeout. Otherwise it
         ' returns the process ID and leaves the process running.
         Return Shell(iFilename, AppWinStyle.MinimizedNoFocus, True, iTimeoutMillisec)
