@@ -42,7 +42,7 @@ Public Class BExRegistryServices
     Public Shared Function RegistryGet(ByVal iSubKeyName As String, ByVal iValueName As String, _
         Optional ByVal iDefault As String = "") As String    ' shall not appear maybe public outside
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lValue As String = ""
         Dim lKey As String
@@ -52,8 +52,8 @@ Public Class BExRegistryServices
         lKey = cKeyPrefix & HelperFunctions.IIfString(iSubKeyName <> String.Empty, "\" & iSubKeyName, "")
 
         Try
-            RateSubKey = Registry.CurrentUser.OpenSubKey(lKey)
-            If RateSubKey Is Nothing Then
+            lSubKey = Registry.CurrentUser.OpenSubKey(lKey)
+            If lSubKey Is Nothing Then
                 RegistryGet = iDefault ' does not exist
                 Exit Function
             End If
@@ -61,12 +61,12 @@ Public Class BExRegistryServices
             ' GetValue returns iDefault when the value is missing. A DWORD value comes back as its
             ' decimal text. A value that cannot convert to String, such as a multi-string, throws,
             ' and the default is used.
-            lValue = RateSubKey.GetValue(iValueName, iDefault)
+            lValue = lSubKey.GetValue(iValueName, iDefault)
 
             lFound = True
         Catch ex As Exception
         Finally
-            If Not RateSubKey Is Nothing Then RateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         ' Errors while opening or reading reach the caller only as iDefault, never as an
@@ -87,7 +87,7 @@ Public Class BExRegistryServices
     Public Shared Function RegistryGetHKLMValue(ByVal iSubKeyName As String, ByVal iValueName As String, _
        Optional ByVal iDefault As String = "") As String    ' shall not appear maybe public outside
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lValue As String = ""
         Dim lKey As String
@@ -97,19 +97,18 @@ Public Class BExRegistryServices
         lKey = cKeyPrefix & HelperFunctions.IIfString(iSubKeyName <> String.Empty, "\" & iSubKeyName, "")
 
         Try
-            RateSubKey = Registry.LocalMachine.OpenSubKey(lKey)
-            If RateSubKey Is Nothing Then
+            lSubKey = Registry.LocalMachine.OpenSubKey(lKey)
+            If lSubKey Is Nothing Then
                 RegistryGetHKLMValue = iDefault ' does not exist
                 Exit Function
             End If
 
-            lValue = RateSubKey.GetValue(iValueName, iDefault)
+            lValue = lSubKey.GetValue(iValueName, iDefault)
 
             lFound = True
-            Dim temporaryValue As String = RateSubKey.GetValue("")
         Catch ex As Exception
         Finally
-            If Not RateSubKey Is Nothing Then RateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         If Not lFound Then lValue = iDefault
@@ -152,7 +151,7 @@ Public Class BExRegistryServices
 
         ' local block
         Dim lValue As Boolean
-        Dim rateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lVal As String = ""
         Dim lKey As String
@@ -161,15 +160,15 @@ Public Class BExRegistryServices
 
         ' try to catch the value
         Try
-            rateSubKey = Registry.CurrentUser.OpenSubKey(lKey)
-            If rateSubKey Is Nothing Then
+            lSubKey = Registry.CurrentUser.OpenSubKey(lKey)
+            If lSubKey Is Nothing Then
                 RegistryGetBool = iDefault ' does not exist
                 Exit Function
             End If
 
             ' Without a default, GetValue returns Nothing for a missing value, which leaves lFound
             ' False.
-            lVal = rateSubKey.GetValue(iValueName)
+            lVal = lSubKey.GetValue(iValueName)
 
             If Not lVal Is Nothing Then
                 ' Boolean.Parse accepts only "True" or "False" in any case, with surrounding
@@ -180,7 +179,7 @@ Public Class BExRegistryServices
             End If
         Catch ex As Exception
         Finally
-            If Not rateSubKey Is Nothing Then rateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         If Not lFound Then lValue = iDefault
@@ -201,7 +200,7 @@ Public Class BExRegistryServices
 ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enum]    ' shall not appear maybe public outside
 
         ' local block
-        Dim rateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lVal As String = ""
         Dim lKey As String
         Dim retVal = iDefault
@@ -210,12 +209,12 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
 
         ' try to catch the value
         Try
-            rateSubKey = Registry.CurrentUser.OpenSubKey(lKey)
-            If rateSubKey Is Nothing Then
+            lSubKey = Registry.CurrentUser.OpenSubKey(lKey)
+            If lSubKey Is Nothing Then
                 Return iDefault ' does not exist
             End If
 
-            lVal = rateSubKey.GetValue(iValueName)
+            lVal = lSubKey.GetValue(iValueName)
 
             If Not lVal Is Nothing Then
                 ' Enum.Parse here is case-sensitive and accepts a member name or a number,
@@ -226,7 +225,7 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
             End If
         Catch ex As Exception
         Finally
-            If Not rateSubKey Is Nothing Then rateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         Return (retVal)
@@ -254,21 +253,21 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
 
         lKey = cKeyPrefix & HelperFunctions.IIfString("" <> iSubKeyName, "\" & iSubKeyName, "")
 
-        Dim rateSubKey As Microsoft.Win32.RegistryKey = Nothing
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing
 
         Try
             ' CreateSubKey opens the key for writing and creates the path if needed. Any failure,
             ' such as missing write access, is swallowed, so the caller cannot tell whether the
             ' value was stored.
-            rateSubKey = Registry.CurrentUser.CreateSubKey(lKey)
+            lSubKey = Registry.CurrentUser.CreateSubKey(lKey)
             ' A String argument is stored as REG_SZ. The Int, Bool and Enum setters all pass text,
             ' so these setters only ever store strings.
-            rateSubKey.SetValue(iValueName, iValue)
-            rateSubKey.Close()
+            lSubKey.SetValue(iValueName, iValue)
+            lSubKey.Close()
         Catch ex As Exception
             ' nothing
         Finally
-            If Not rateSubKey Is Nothing Then rateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
     End Sub
@@ -321,16 +320,16 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
 
         lKey = cKeyPrefix & HelperFunctions.IIfString("" <> iSubKeyName, "\" & iSubKeyName, "")
 
-        Dim rateSubKey As Microsoft.Win32.RegistryKey = Nothing
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing
 
         Try
-            ' If the key does not exist, rateSubKey stays Nothing and DeleteValue fails. That
+            ' If the key does not exist, lSubKey stays Nothing and DeleteValue fails. That
             ' error, like a missing value or a missing tree, reaches only the trace and never the
             ' caller.
-            rateSubKey = Registry.CurrentUser.OpenSubKey(lKey, True)
+            lSubKey = Registry.CurrentUser.OpenSubKey(lKey, True)
 
             If Len(iValueName) > 0 Then
-                rateSubKey.DeleteValue(iValueName)
+                lSubKey.DeleteValue(iValueName)
             Else
                 ' With no value name the whole sub-key tree is removed. An empty iSubKeyName here
                 ' deletes Software\SAP\BEx with every BEx setting of the current user.
@@ -340,7 +339,7 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
         Catch ex As Exception
             BExTrace.WriteException("-", ex)
         Finally
-            If Not rateSubKey Is Nothing Then rateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
     End Sub
@@ -359,7 +358,7 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
     ''' <remarks>Work either Standard HKEY_CLASSES_ROOT, or with LOCAL_MACHINE</remarks>
     Public Shared Function registryEntry(ByRef ikey1 As String, ByRef ikey2 As String, Optional ByVal iLocalMachine As Boolean = False) As String
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing
         Dim lResult As String = ""
 
         ' ikey1 is a key path and ikey2 a value name read from that key, not a sub-key. A missing
@@ -367,32 +366,32 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
         If Not iLocalMachine Then
             ' Obtain the results from Symbol 
             Try
-                RateSubKey = Registry.ClassesRoot.OpenSubKey(ikey1)
-                If RateSubKey Is Nothing Then
+                lSubKey = Registry.ClassesRoot.OpenSubKey(ikey1)
+                If lSubKey Is Nothing Then
                     registryEntry = lResult
                     Exit Function
                 End If
 
-                lResult = RateSubKey.GetValue(ikey2)
+                lResult = lSubKey.GetValue(ikey2)
             Catch ex As Exception
             Finally
-                If Not RateSubKey Is Nothing Then RateSubKey.Close()
+                If Not lSubKey Is Nothing Then lSubKey.Close()
             End Try
 
 
             Return lResult
         Else
             Try
-                RateSubKey = Registry.LocalMachine.OpenSubKey(ikey1)
-                If RateSubKey Is Nothing Then
+                lSubKey = Registry.LocalMachine.OpenSubKey(ikey1)
+                If lSubKey Is Nothing Then
                     registryEntry = lResult
                     Exit Function
                 End If
 
-                lResult = RateSubKey.GetValue(ikey2)
+                lResult = lSubKey.GetValue(ikey2)
             Catch ex As Exception
             Finally
-                If Not RateSubKey Is Nothing Then RateSubKey.Close()
+                If Not lSubKey Is Nothing Then lSubKey.Close()
             End Try
 
             Return lResult
@@ -410,25 +409,25 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
     ''' <remarks>under HKCR</remarks>
     Public Shared Function RegistryGetHKCR(ByRef ikey1 As String, ByRef ikey2 As String, Optional ByVal iDefault As String = "") As String    ' shall not appear maybe public outside
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lValue As String = ""
 
         Try
-            RateSubKey = Registry.ClassesRoot.OpenSubKey(ikey1 & "\" & ikey2)
-            If RateSubKey Is Nothing Then
+            lSubKey = Registry.ClassesRoot.OpenSubKey(ikey1 & "\" & ikey2)
+            If lSubKey Is Nothing Then
                 RegistryGetHKCR = iDefault ' does not exist
                 Exit Function
             End If
 
             ' A key that exists but has no default value yields Nothing with lFound set, so the
             ' caller receives Nothing, not iDefault. VB treats it as equal to "", and Len gives 0.
-            lValue = RateSubKey.GetValue("")
+            lValue = lSubKey.GetValue("")
 
             lFound = True
         Catch ex As Exception
         Finally
-            If Not RateSubKey Is Nothing Then RateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         If Not lFound Then lValue = iDefault
@@ -446,23 +445,23 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
     ''' <remarks>under HKLM</remarks>
     Public Shared Function RegistryGetHKLM(ByRef ikey1 As String, ByRef ikey2 As String, Optional ByVal iDefault As String = "") As String    ' shall not appear maybe public outside
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lValue As String = ""
 
         Try
-            RateSubKey = Registry.LocalMachine.OpenSubKey(ikey1 & "\" & ikey2)
-            If RateSubKey Is Nothing Then
+            lSubKey = Registry.LocalMachine.OpenSubKey(ikey1 & "\" & ikey2)
+            If lSubKey Is Nothing Then
                 RegistryGetHKLM = iDefault ' does not exist
                 Exit Function
             End If
 
-            lValue = RateSubKey.GetValue("")
+            lValue = lSubKey.GetValue("")
 
             lFound = True
         Catch ex As Exception
         Finally
-            If Not RateSubKey Is Nothing Then RateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         If Not lFound Then lValue = iDefault
@@ -482,25 +481,25 @@ ByVal iType As System.Type, Optional ByVal iDefault As [Enum] = Nothing) As [Enu
     Public Shared Function RegistryGetHKLMNamed(ByRef ikey1 As String, ByRef ikey2 As String, _
        ByRef iName As String, Optional ByVal iDefault As String = "") As String    ' shall not appear maybe public outside
 
-        Dim RateSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
+        Dim lSubKey As Microsoft.Win32.RegistryKey = Nothing ' shall not appear maybe public outside
         Dim lFound As Boolean = False
         Dim lValue As String = ""
 
         Try
-            RateSubKey = Registry.LocalMachine.OpenSubKey(ikey1 & "\" & ikey2)
-            If RateSubKey Is Nothing Then
+            lSubKey = Registry.LocalMachine.OpenSubKey(ikey1 & "\" & ikey2)
+            If lSubKey Is Nothing Then
                 RegistryGetHKLMNamed = iDefault ' does not exist
                 Exit Function
             End If
 
             ' A missing value name returns Nothing rather than iDefault; iDefault applies only
             ' when the key is missing or reading fails.
-            lValue = RateSubKey.GetValue(iName)
+            lValue = lSubKey.GetValue(iName)
 
             lFound = True
         Catch ex As Exception
         Finally
-            If Not RateSubKey Is Nothing Then RateSubKey.Close()
+            If Not lSubKey Is Nothing Then lSubKey.Close()
         End Try
 
         If Not lFound Then lValue = iDefault
@@ -822,14 +821,11 @@ Optional ByRef local_machine As Boolean = False) As String
     ''' </summary>
     Public Shared Function RegistryIncrementHKLM(ByVal iAppKey As String) As Integer
         Dim lAppKeys As Integer = 0
-        Dim keyname, valkey As String
 
         Try
-            keyname = cSAPBEXHKLM
-            valkey = "FrontendUsage"
             ' A missing or non-numeric count starts from 0, so the first call for an add-in
             ' returns 1.
-            lAppKeys = Integer.Parse(BExRegistryServices.RegistryGetHKLMNamed(keyname, valkey, iAppKey, "0"))
+            lAppKeys = Integer.Parse(BExRegistryServices.RegistryGetHKLMNamed(cSAPBEXHKLM, "FrontendUsage", iAppKey, "0"))
         Catch ex As Exception
             lAppKeys = 0
         End Try
@@ -837,12 +833,10 @@ Optional ByRef local_machine As Boolean = False) As String
         lAppKeys = lAppKeys + 1
 
         Try
-            keyname = cSAPBEXHKLM
-            valkey = "FrontendUsage"
             ' Writing under HKEY_LOCAL_MACHINE usually needs elevated rights. RegistrySetHKLMNamed
             ' swallows a failure, so the returned count is the incremented one whether or not it
             ' was stored.
-            Call BExRegistryServices.RegistrySetHKLMNamed(keyname, valkey, iAppKey, lAppKeys.ToString)
+            Call BExRegistryServices.RegistrySetHKLMNamed(cSAPBEXHKLM, "FrontendUsage", iAppKey, lAppKeys.ToString)
         Catch ex As Exception
         End Try
 
