@@ -66,7 +66,7 @@ Dim ltByteUid(16) As Byte
       llDividend = llRemainder * 65536L + ltWordsUId(lj)
 
       'Compute new quotient and new remainder
-      llQuotient = CLng(llDividend \ 36)    'Computes integer part (use \ instead of})
+      llQuotient = llDividend \ 36    'Computes integer part (use \ instead of})
       ' Dividends are never negative, so the remainder is 0 to 35 and always indexes psChar36.
       llRemainder = CInt(llDividend Mod 36)  'Computes remainder
 

@@ -506,7 +506,7 @@ L0:
         ''' </summary>
         Public Sub New(ByVal Size As Integer)
             Me.mSize = CType(Size, Short)
-            Me.mValue = New String(CChar(" "), Me.mSize)
+            Me.mValue = New String(" "c, Me.mSize)
         End Sub
 
         Public Property Value() As String
@@ -518,7 +518,7 @@ L0:
                 ' becomes "abc  " and "abcdefg" becomes "abcde". A Nothing value raises
                 ' NullReferenceException.
                 If Value.Length < Me.mSize Then
-                    Me.mValue = Value & New String(CChar(" "), Me.mSize - Value.Length)
+                    Me.mValue = Value & New String(" "c, Me.mSize - Value.Length)
                 Else
                     Me.mValue = Value.Substring(0, Me.mSize)
                 End If

@@ -100,9 +100,9 @@ Public Class BExParameter
         Dim strWriter As New StringWriter()
         section = FillParamStructure()
         Try
-            Dim x As XmlSerializer
-            x = New System.Xml.Serialization.XmlSerializer(section.GetType())
-            x.Serialize(strWriter, section)
+            Dim serializer As XmlSerializer
+            serializer = New System.Xml.Serialization.XmlSerializer(section.GetType())
+            serializer.Serialize(strWriter, section)
         Catch e As Exception
             System.Diagnostics.Trace.WriteLine("Serialization failed: " & e.Message)
         End Try

@@ -15,8 +15,7 @@ Public Class BExTypeConversions
             If iColor.IsNamedColor And Not iAlwaysHex Then
                 Return iColor.Name
             Else
-                Dim oColorString As String = String.Format("#{0:X02}{1:X02}{2:X02}", iColor.R, iColor.G, iColor.B)
-                Return oColorString
+                Return String.Format("#{0:X02}{1:X02}{2:X02}", iColor.R, iColor.G, iColor.B)
             End If
         End Function
 
@@ -24,7 +23,7 @@ Public Class BExTypeConversions
             '   if the string seems to be the result of Color.ToString() ...'Color [(String)]' ... strip all characters except (String) 
             If iColorString.StartsWith("Color [") AndAlso iColorString.EndsWith("]") Then
                 ' Strips the Color.ToString() wrapper, so "Color [Red]" becomes "Red".
-                iColorString = iColorString.Substring(CStr("Color [").Length)
+                iColorString = iColorString.Substring("Color [".Length)
                 iColorString = iColorString.Substring(0, iColorString.Length - 1)
             End If
 

@@ -101,7 +101,7 @@ Public Class EscapingServices
     Shared Function ByteArrNarrow2String(ByVal iBytes As Byte()) As String
         Dim oSWriter As New System.IO.StringWriter
         For i As Integer = 0 To iBytes.Length - 1
-            oSWriter.Write(ChrW((iBytes(i))))
+            oSWriter.Write(ChrW(iBytes(i)))
         Next
         Return oSWriter.GetStringBuilder.ToString
     End Function
@@ -189,12 +189,10 @@ Public Class EscapingServices
     ' ----------------------------------------------------------------------------------------------
     Shared Function decodeBase64toBitmap(ByVal iBase64String As String) As Bitmap
 
-        Dim oBitmap As Bitmap
         Try
             ' GDI+ reads from the stream during the Bitmap's lifetime, so the stream is not closed
             ' here.
-            oBitmap = New Bitmap(decodeBase64toStream(iBase64String))
-            Return oBitmap
+            Return New Bitmap(decodeBase64toStream(iBase64String))
         Catch e As Exception
             BExTrace.WriteException("Decoding of Bitmap failed", e)
             Throw e
@@ -204,8 +202,8 @@ Public Class EscapingServices
 
     Shared Function decodeBase64toStream(ByVal iBase64String As String) As System.IO.MemoryStream
 
-        Dim iByteArray As Byte() = New Byte(cBufferSize) {}
-        Dim iBytesRead As Integer = 0
+        Dim oByteArray As Byte() = New Byte(cBufferSize) {}
+        Dim oBytesRead As Integer = 0
 
         Dim oMStream As System.IO.MemoryStream = New System.IO.MemoryStream(iBase64String.Length)
         Dim oBWriter As System.IO.BinaryWriter = New System.IO.BinaryWriter(oMStream)
@@ -216,9 +214,9 @@ Public Class EscapingServices
         oXmlTextR.MoveToContent()
         Do
             ' The loop ends at the first chunk shorter than cBufferSize.
-            iBytesRead = oXmlTextR.ReadBase64(iByteArray, 0, cBufferSize)
-            oBWriter.Write(iByteArray, 0, iBytesRead)
-        Loop While iBytesRead >= cBufferSize
+            oBytesRead = oXmlTextR.ReadBase64(oByteArray, 0, cBufferSize)
+            oBWriter.Write(oByteArray, 0, oBytesRead)
+        Loop While oBytesRead >= cBufferSize
 
         oBWriter.Flush()
         ' Rewound so that callers read from the start.
