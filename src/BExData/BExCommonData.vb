@@ -68,9 +68,9 @@ Namespace BExData
                         MsgBox("so nicht: " & ex.Message)
                     End Try
                     Dim lSelRowsSystem As DataRow() = lDTRowsOrigin.Select("ORIGIN='SYSTEM'")
-                    Dim lVarContents As Integer
-                    For lVarContents = 0 To lSelRowsSystem.Length - 1
-                        lSelRowsSystem(lVarContents).Delete()
+                    Dim lInx As Integer
+                    For lInx = 0 To lSelRowsSystem.Length - 1
+                        lSelRowsSystem(lInx).Delete()
                     Next
                 End If
                 lDTRowsOrigin.Select() ' to make sure that no more references exist
