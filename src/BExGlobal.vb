@@ -426,7 +426,7 @@ L0:
 
         gGotOSVersionInfo = True
 
-        Dim OSVersion As Integer
+        Dim lMinorVersion As Integer
 
         ' Determine the Platformtype (OS)
         Select Case Environment.OSVersion.Platform
@@ -437,16 +437,16 @@ L0:
 
             Case PlatformID.Win32Windows
                 ' Win32Windows minor versions other than 0, 10 and 90 likewise keep the defaults.
-                OSVersion = Environment.OSVersion.Version.Minor
-                If OSVersion = 0 Then
+                lMinorVersion = Environment.OSVersion.Version.Minor
+                If lMinorVersion = 0 Then
                     ' Is Windows 95
                     gOSVersionString = "Windows 95"
                     gOSVersion = EnumOSVersion.WIN95
-                ElseIf OSVersion = 10 Then
+                ElseIf lMinorVersion = 10 Then
                     ' Is Windows 98
                     gOSVersionString = "Windows 98"
                     gOSVersion = EnumOSVersion.WIN98
-                ElseIf OSVersion = 90 Then
+                ElseIf lMinorVersion = 90 Then
                     ' Is Windows Me 
                     gOSVersionString = "Windows Me"
                     gOSVersion = EnumOSVersion.WINME
