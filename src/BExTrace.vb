@@ -689,7 +689,7 @@ Public Class BExTrace
     Public Shared Sub Write(ByVal us As String, ByVal iMinReqTraceLevel As TraceLevel)
         ' Unlike Write(TraceLevel, String), this overload skips mTraceQueue and writes straight to
         ' the listeners, so its text can appear ahead of text still waiting in the queue.
-        If CType(TrcApp.Level, Integer) >= CType(iMinReqTraceLevel, Integer) Then
+        If TrcApp.Level >= iMinReqTraceLevel Then
             If msIsHead Then System.Diagnostics.Trace.Write(AddPerfInfo() + AddThreadInfo())
             System.Diagnostics.Trace.Write(us)
             msIsHead = False
@@ -702,7 +702,7 @@ Public Class BExTrace
     ''' Write(String, TraceLevel), which writes directly.
     ''' </summary>
     Public Shared Sub Write(ByVal iMinReqTraceLevel As TraceLevel, ByVal us As String)
-        If CType(TrcApp.Level, Integer) >= CType(iMinReqTraceLevel, Integer) Then
+        If TrcApp.Level >= iMinReqTraceLevel Then
             If msIsHead Then InternalWriteTrace(AddPerfInfo() + AddThreadInfo())
             InternalWriteTrace(us)
             msIsHead = False
@@ -749,7 +749,7 @@ Public Class BExTrace
     ''' <param name="istrA"></param>
     ''' <remarks></remarks>
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then
+        If TrcApp.Level >= iTraceLevel Then
             ' An unfinished line from an earlier Write is closed first, so the prefix begins a
             ' fresh line.
             If Not msIsHead Then InternalWriteTrace(vbCrLf)
@@ -802,30 +802,30 @@ Public Class BExTrace
     ''' <param name="iStrB"></param>
     ''' <remarks></remarks>
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then WriteLine(iTraceLevel, istrA + iStrB)
+        If TrcApp.Level >= iTraceLevel Then WriteLine(iTraceLevel, istrA + iStrB)
     End Sub
 
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String, ByVal iStrC As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then WriteLine(iTraceLevel, istrA + iStrB + iStrC)
+        If TrcApp.Level >= iTraceLevel Then WriteLine(iTraceLevel, istrA + iStrB + iStrC)
     End Sub
 
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String, ByVal iStrC As String, ByVal iStrD As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD)
+        If TrcApp.Level >= iTraceLevel Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD)
     End Sub
 
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String, ByVal iStrC As String, ByVal iStrD As String, _
                                 ByVal iStrE As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD + iStrE)
+        If TrcApp.Level >= iTraceLevel Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD + iStrE)
     End Sub
 
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String, ByVal iStrC As String, ByVal iStrD As String, _
                                 ByVal iStrE As String, ByVal iStrF As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD + iStrE + iStrF)
+        If TrcApp.Level >= iTraceLevel Then WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD + iStrE + iStrF)
     End Sub
 
     Public Shared Sub WriteLine(ByVal iTraceLevel As TraceLevel, ByVal istrA As String, ByVal iStrB As String, ByVal iStrC As String, ByVal iStrD As String, _
                                 ByVal iStrE As String, ByVal iStrF As String, ByVal iStrG As String)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then _
+        If TrcApp.Level >= iTraceLevel Then _
             WriteLine(iTraceLevel, istrA + iStrB + iStrC + iStrD + iStrE + iStrF + iStrG)
     End Sub
 
@@ -884,7 +884,7 @@ Public Class BExTrace
     End Sub
 
     Public Shared Sub WriteLineNumber(ByVal us As String, Optional ByVal iTraceLevel As TraceLevel = TraceLevel.Info)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then
+        If TrcApp.Level >= iTraceLevel Then
             If Not msIsHead Then System.Diagnostics.Trace.Write(vbCrLf)
             System.Diagnostics.Trace.WriteLine(BExTextServices.StringAddLineNumber(us, Tab + ">"))
             msIsHead = True
@@ -905,7 +905,7 @@ Public Class BExTrace
     End Sub
 
     Public Shared Sub WriteException(ByVal iComment As String, ByVal iException As Exception, ByVal iTraceLevel As TraceLevel)
-        If CType(TrcApp.Level, Integer) >= CType(iTraceLevel, Integer) Then
+        If TrcApp.Level >= iTraceLevel Then
             If Not msIsHead Then System.Diagnostics.Trace.Write(vbCrLf)
             InternalWriteLineTrace(AddPerfInfo() + AddThreadInfo() + iComment)
             ' The comment line needs only iTraceLevel, but exception details are added only when
